@@ -10,12 +10,6 @@ Partial Public Class frmAutoSetup
 	Private WithEvents m_activesync As ActiveSync
 	
 	
-	''' <summary>
-	''' Both calls return 0 on success, and each caller maps the other codes to its own messages.
-	''' Callers set CurrentDirectory to the sync install folder before calling.
-	''' </summary>
-	Private Declare Function DEVICETODESKTOP Lib "adofiltr.dll" (ByVal desktoplocn As String, ByVal tablelist As String, ByVal sync As Boolean, ByVal overwrite As Integer, ByVal devicelocn As String) As Integer
-	Private Declare Function DESKTOPTODEVICE Lib "adofiltr.dll" (ByVal desktoplocn As String, ByVal tablelist As String, ByVal sync As Boolean, ByVal overwrite As Integer, ByVal devicelocn As String) As Integer
 	Private Sub m_activesync_Active() Handles m_activesync.Active
 		StatusBar1.Text = "Active Sync:  Connected"
 	End Sub
@@ -32,8 +26,6 @@ Partial Public Class frmAutoSetup
 		ShowButtons(StepNo.OKCancel)
 		Button3.Visible = True
 		
-		'Keep the UI thread single-threaded apartment
-		System.Threading.Thread.CurrentThread.ApartmentState = Threading.ApartmentState.STA
 		lblIntro.Size = New System.Drawing.Size(373, 150)
 		lblIntro.Location = New System.Drawing.Point(10, 95)
 		
