@@ -23,6 +23,7 @@ Partial Public Class frmAutoSetup
         ' semicolons still parse.
         cnNew.ConnectionString = "Provider=""Microsoft.Jet.OLEDB.4.0"";Data Source=""" & sMDBPath & """"
         cnOld.ConnectionString = "Provider=""Microsoft.Jet.OLEDB.4.0"";Data Source=""" & sMDBOldPath & """"
+        cnOldx.ConnectionString = cnOld.ConnectionString
 
         Try
             Dim dsTempLoader As New DataSet()

@@ -78,7 +78,14 @@ Public Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.Wait(TimeSpan.FromSeconds(90)) Then Throw New TimeoutException("The form code did not finish")
+        If Not done.Wait(TimeSpan.FromSeconds(40)) Then
+            ' A dialog nobody answered: close it so that the tests after this one can run.
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                f.BeginInvoke(New Action(AddressOf f.Close))
+            Next
+            done.Wait(TimeSpan.FromSeconds(20))
+            Throw New TimeoutException("The form code did not finish: " & If(failure Is Nothing, "", failure.Message))
+        End If
         If failure IsNot Nothing Then Throw New Exception("Form code failed", failure)
     End Sub
 
@@ -149,5 +156,37 @@ Public Module Ui
                 Yield d
             Next
         Next
+    End Function
+End Module
+
+''' <summary>Makes and reads databases in the Jet stand-in's format (SQLite) apart from the program.</summary>
+Public Module Databases
+
+    ''' <summary>A copy of the shipped shell database with the rows of the named sample scripts.</summary>
+    Public Sub Make(ByVal file As String, ByVal ParamArray samples() As String)
+        IO.File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PFL2-2002Shell.mdb"), file, True)
+        For Each sample As String In samples
+            Execute(file, IO.File.ReadAllText(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "sample", sample & ".sql")))
+        Next
+    End Sub
+
+    Public Sub Execute(ByVal file As String, ByVal sql As String)
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+            connection.Open()
+            Using command As New Mono.Data.Sqlite.SqliteCommand(sql, connection)
+                command.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Public Function Query(ByVal file As String, ByVal sql As String) As Data.DataTable
+        Dim table As New Data.DataTable
+        Using connection As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & file)
+            connection.Open()
+            Using adapter As New Mono.Data.Sqlite.SqliteDataAdapter(sql, connection)
+                adapter.Fill(table)
+            End Using
+        End Using
+        Return table
     End Function
 End Module
