@@ -37,6 +37,8 @@ Public Class Sandbox
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The transfer leaves the current directory in the sandbox, as it does in ActiveSync's folder.
+        Environment.CurrentDirectory = AppDomain.CurrentDomain.BaseDirectory
         If Directory.Exists(Root) Then Directory.Delete(Root, True)
     End Sub
 End Class
