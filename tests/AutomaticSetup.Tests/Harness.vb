@@ -14,6 +14,8 @@ Public Class Sandbox
     Public ReadOnly Desktop As String = Path.Combine(Root, "desktop")
     Public ReadOnly Device As String = Path.Combine(Root, "device")
     Public ReadOnly DeviceApp As String = Path.Combine(Device, "Program Files", "Pocket Flight Log")
+    Public ReadOnly DeviceDb As String = Path.Combine(DeviceApp, "Data", "PFL2.cdb")
+    Public ReadOnly DesktopDb As String = Path.Combine(Desktop, "Data", "PFL2.mdb")
 
     Public Sub New(Optional ByVal deviceDBPath As String = "\Program Files\Pocket Flight Log\Data\PFL2.cdb")
         Directory.CreateDirectory(Path.Combine(Desktop, "Data"))

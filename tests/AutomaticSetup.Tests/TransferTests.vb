@@ -6,8 +6,8 @@ Public Class TransferTests
     ' A sandbox whose device holds the sample device database and whose desktop the sample desktop one.
     Private Shared Function WithDatabases() As Sandbox
         Dim box As New Sandbox
-        Make(Path.Combine(box.DeviceApp, "Data", "PFL2.cdb"), "device")
-        Make(Path.Combine(box.Desktop, "Data", "PFL2.mdb"), "desktop")
+        Make(box.DeviceDb, "device")
+        Make(box.DesktopDb, "desktop")
         Return box
     End Function
 
@@ -56,8 +56,6 @@ Public Class TransferTests
     <Fact>
     Public Sub DeviceToDesktop_RebuildsTheDesktopDatabaseFromTheDevice_AndPushesItBack()
         Using box As Sandbox = WithDatabases()
-            Dim deviceDb As String = Path.Combine(box.DeviceApp, "Data", "PFL2.cdb")
-            Dim desktopDb As String = Path.Combine(box.Desktop, "Data", "PFL2.mdb")
             Dim done As List(Of String) = Press("All Done", "OK")
             Assert.Equal("Transfer Complete", Transfer())
             Assert.Single(done)
@@ -65,9 +63,9 @@ Public Class TransferTests
             Assert.Equal("N28PA", Query(desktopBackup, "SELECT strTail FROM tblFlightLogPPC").Rows(0)(0))
             Dim deviceBackup As String = Backups(box.DeviceApp).Single()
             Assert.Matches("PFL2-\d+\w+\d{4}-\d+\.cdb$", deviceBackup)
-            Assert.Equal(New String() {"70-0461", "N172SP"}, Query(desktopDb, "SELECT strTail FROM tblFlightLogPPC ORDER BY strTail").Rows.Cast(Of Data.DataRow).Select(Function(r) CStr(r(0))).ToArray())
-            Assert.Equal(New Date(1899, 12, 30, 13, 10, 0), CDate(Query(desktopDb, "SELECT dteOut FROM tblFlightLogPPC WHERE EventID = 2").Rows(0)(0)))
-            Assert.Equal(File.ReadAllBytes(desktopDb), File.ReadAllBytes(deviceDb))
+            Assert.Equal(New String() {"70-0461", "N172SP"}, Query(box.DesktopDb, "SELECT strTail FROM tblFlightLogPPC ORDER BY strTail").Rows.Cast(Of Data.DataRow).Select(Function(r) CStr(r(0))).ToArray())
+            Assert.Equal(New Date(1899, 12, 30, 13, 10, 0), CDate(Query(box.DesktopDb, "SELECT dteOut FROM tblFlightLogPPC WHERE EventID = 2").Rows(0)(0)))
+            Assert.Equal(File.ReadAllBytes(box.DesktopDb), File.ReadAllBytes(box.DeviceDb))
             Assert.Empty(Application.OpenForms)
         End Using
     End Sub
@@ -75,14 +73,12 @@ Public Class TransferTests
     <Fact>
     Public Sub DesktopToDevice_BacksUpTheDeviceDatabaseAndPushesTheDesktopOne()
         Using box As Sandbox = WithDatabases()
-            Dim deviceDb As String = Path.Combine(box.DeviceApp, "Data", "PFL2.cdb")
-            Dim desktopDb As String = Path.Combine(box.Desktop, "Data", "PFL2.mdb")
-            Dim desktopBefore As Byte() = File.ReadAllBytes(desktopDb)
+            Dim desktopBefore As Byte() = File.ReadAllBytes(box.DesktopDb)
             Dim done As List(Of String) = Press("All Done", "OK")
             Assert.Equal("Transfer Complete", Transfer(Sub(form) Ctl(Of RadioButton)(form, "rdoDesktopToDevice").PerformClick()))
             Assert.Single(done)
-            Assert.Equal(desktopBefore, File.ReadAllBytes(desktopDb))
-            Assert.Equal(desktopBefore, File.ReadAllBytes(deviceDb))
+            Assert.Equal(desktopBefore, File.ReadAllBytes(box.DesktopDb))
+            Assert.Equal(desktopBefore, File.ReadAllBytes(box.DeviceDb))
             Assert.Equal("N172SP", Query(Backups(box.DeviceApp).Single(), "SELECT strTail FROM tblFlightLogPPC WHERE EventID = 1").Rows(0)(0))
             Assert.Empty(Backups(box.Desktop))
         End Using
@@ -95,9 +91,8 @@ Public Class TransferTests
             Dim done As List(Of String) = Press("All Done", "OK")
             Assert.Equal("Transfer Complete", Transfer())
             Assert.Single(done)
-            Dim deviceDb As String = Path.Combine(box.DeviceApp, "Data", "PFL2.cdb")
-            Assert.Equal(File.ReadAllBytes(Path.Combine(box.Desktop, "Data", "PFL2.mdb")), File.ReadAllBytes(deviceDb))
-            Assert.Equal(0, Query(deviceDb, "SELECT * FROM tblFlightLogPPC").Rows.Count)
+            Assert.Equal(File.ReadAllBytes(box.DesktopDb), File.ReadAllBytes(box.DeviceDb))
+            Assert.Equal(0, Query(box.DeviceDb, "SELECT * FROM tblFlightLogPPC").Rows.Count)
         End Using
     End Sub
 
