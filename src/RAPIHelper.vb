@@ -13,7 +13,7 @@ Module RAPIhelper
 
             BackupPFL2 = False
             sDevicePath = sDeviceInstalledDir & "\Data"
-            If Trim(sDevicePath) = "" Then
+            If Trim(sDeviceInstalledDir) = "" Then
                 BackupPFL2 = False
                 Exit Function
             End If
@@ -59,6 +59,8 @@ Module RAPIhelper
                 Finally
 
                 End Try
+            Else
+                Exit Function
             End If
 
         Catch ex As Exception
@@ -90,7 +92,7 @@ Module RAPIhelper
             Try
                 ' Reading the size of the app's file works as an install check. Any exception
                 ' returns False and disconnects.
-                oRAPI.GetDeviceFileSize(sAppPath + "\PocketFlightLog.vb")
+                oRAPI.GetDeviceFileSize(sAppPath + "\PocketFlightLog.exe")
             Catch e As Exception
                 MsgBox(e.ToString, MsgBoxStyle.Information, "Install Pocket Flight Log On Your Device")
                 oRAPI.Disconnect()
@@ -131,6 +133,7 @@ Module RAPIhelper
             DeviceDBPathValue = DeviceSetting.GetValue("DeviceInstalledDir", "\Program Files\Pocket Flight Log")
 
             GetDeviceInstalledDir = DeviceDBPathValue.ToString
+            DeviceSetting.Close()
 
         Catch e As Exception
             MsgBox(e.ToString, MsgBoxStyle.Information, "Install Pocket Flight Log On Your Device")
@@ -162,6 +165,7 @@ Module RAPIhelper
             DeviceDBPathValue = DeviceSetting.GetValue("DeviceDBPath", "\Program Files\Pocket Flight Log\Data\PFL2.cdb")
 
             GetDeviceDBPath = DeviceDBPathValue.ToString
+            DeviceSetting.Close()
 
         Catch e As Exception
             MsgBox(e.ToString, MsgBoxStyle.Information, "Install Pocket Flight Log On Your Device")

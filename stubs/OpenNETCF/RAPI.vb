@@ -184,6 +184,10 @@ Namespace OpenNETCF.Desktop.Communication
             Next
             Return defaultValue
         End Function
+
+        ' The key holds no handle on the device's registry file: each read opens the file anew.
+        Public Sub Close()
+        End Sub
     End Class
 
 End Namespace

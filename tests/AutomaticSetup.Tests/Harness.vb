@@ -21,7 +21,7 @@ Public Class Sandbox
         Directory.CreateDirectory(Path.Combine(Desktop, "Data"))
         Directory.CreateDirectory(Path.Combine(DeviceApp, "Data"))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Data", "PFL2-2002Shell.mdb"), Path.Combine(Desktop, "Data", "PFL2-2002Shell.mdb"))
-        File.WriteAllText(Path.Combine(DeviceApp, "PocketFlightLog.vb"), "")
+        File.WriteAllText(Path.Combine(DeviceApp, "PocketFlightLog.exe"), "")
         File.WriteAllText(Path.Combine(Device, "Registry.ini"), "[HKEY_LOCAL_MACHINE\SOFTWARE\EvroTia\PocketFlightLog\Settings]" & vbLf & _
             "DeviceInstalledDir=\Program Files\Pocket Flight Log" & vbLf & "DeviceDBPath=" & deviceDBPath & vbLf)
         Environment.SetEnvironmentVariable("DEVICE_DIR", Device)
