@@ -57,10 +57,10 @@ Partial Public Class frmAutoSetup
 		If OverWriteDesktopOnCopy Then
 			Dim sDateTimeString As String
 			Try 
-				' Hour and minute are not zero-padded, so 1:15 and 11:5 both give "115". Two
-				' backups in the same minute get the same name, Move throws, and the function
-				' returns False.
-				sDateTimeString = "-" & Now.Day.ToString & Format(Now, "MMM") & Now.Year.ToString & "-" & Now.Hour.ToString & Now.Minute.ToString
+				' The hour is not zero-padded, but minutes are, so 1:15 gives "115" and 11:05
+				' "1105". Two backups in the same minute get the same name, Move throws, and the
+				' function returns False.
+				sDateTimeString = "-" & Now.Day.ToString & Format(Now, "MMM") & Now.Year.ToString & "-" & Now.Hour.ToString & Format(Now, "mm")
 				If System.IO.File.Exists(sMDBPath) Then
 					System.IO.File.Move(sMDBPath, sDesktopRoot & "\BackupData\PFL2" & sDateTimeString & ".mdb")
 				End If
@@ -222,15 +222,16 @@ NewTry:
                 MsgBox(ex.Message & ". " & achung, MsgBoxStyle.Critical, "Copy Database From Device Error")
             End If
         Finally
+            StopThread()
         End Try
 
 
     End Function
 	
 	''' <summary>
-	''' Pushes the desktop database to the device with sync on. It returns False only for the in-use
-	''' code, unknown codes, or an exception. Canceled, driver missing and not connected all return
-	''' True.
+	''' Pushes the desktop database to the device with sync on. It returns True only when the copy
+	''' succeeds: the in-use, canceled, driver missing, not connected and unknown codes, or an
+	''' exception, return False.
 	''' </summary>
 	Private Function SetupSync() As Boolean
 		Dim iCpyDsk As Integer
@@ -267,17 +268,17 @@ NewTry:
 					Label1.Text = "Transfer Canceled"
 					Label2.Text = ""
 					Label3.Text = ""
-					SetupSync = True
+					SetupSync = False
 				Case 3
 					Label1.Text = "Access Driver Not Installed"
 					Label2.Text = ""
 					Label3.Text = ""
-					SetupSync = True
+					SetupSync = False
 				Case -2147023170
 					Label1.Text = "Device Not Connected"
 					Label2.Text = ""
 					Label3.Text = ""
-					SetupSync = True
+					SetupSync = False
 				Case Else
 					Label1.Text = "Unknown Result Code: " & CStr(iCpyDsk)
 					Label2.Text = ""
@@ -289,7 +290,7 @@ NewTry:
 			End Select
 			
 		Catch ex As System.Exception
-			
+			StopThread()
 			MsgBox(ex.Message, MsgBoxStyle.Critical, "Database Transfer Error")
 			
 		End Try

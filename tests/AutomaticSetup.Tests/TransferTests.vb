@@ -97,6 +97,25 @@ Public Class TransferTests
     End Sub
 
     <Fact>
+    Public Sub DeviceGone_TheDeviceBackupAndThePushReportFailure()
+        Using box As Sandbox = WithDatabases()
+            Directory.Delete(box.Device, True)
+            Dim backup As Reflection.MethodInfo = GetType(frmAutoSetup).Assembly.GetType("AutomaticSetup.RAPIhelper").GetMethod("BackupPFL2")
+            Assert.False(CBool(backup.Invoke(Nothing, New Object() {New OpenNETCF.Desktop.Communication.RAPI, "\Program Files\Pocket Flight Log"})))
+            Dim pushed As Boolean = True, label As String = Nothing
+            Ui.Run(Sub()
+                       Dim form As New frmAutoSetup
+                       form.Show()
+                       form.sCDBPath = "\Program Files\Pocket Flight Log\Data\PFL2.cdb"
+                       pushed = CBool(GetType(frmAutoSetup).GetMethod("SetupSync", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, Nothing))
+                       label = Ctl(Of Label)(form, "Label1").Text
+                   End Sub)
+            Assert.False(pushed)
+            Assert.Equal("Device Not Connected", label)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub DeviceDroppingDuringTheCopy_BringsTheConnectPrompt_AndCancelEndsIncomplete()
         Using box As Sandbox = WithDatabases()
             ' The shell database is a pipe, so the transfer waits in StartupStuff's copy of it
