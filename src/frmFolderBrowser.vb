@@ -75,9 +75,9 @@ Public Class frmFolderBrowser
                     Dim oChild As New System.Windows.Forms.TreeNode
                     oChild.Text = fileInfo.FileName
 
-                    ' Only entries whose attributes equal exactly 16 or 272 are added. Files, and
-                    ' folders with any other attribute combination, never appear.
-                    If fileInfo.FileAttributes = 16 Or fileInfo.FileAttributes = 272 Then
+                    ' Only entries with the directory bit (16) set are added, whatever other
+                    ' attributes they carry. Files never appear.
+                    If (fileInfo.FileAttributes And 16) = 16 Then
                         'folder
                         oChild.ImageIndex = 0
                         oChild.SelectedImageIndex = 0

@@ -107,6 +107,8 @@ Public Class WizardTests
         Using box As New Sandbox
             Directory.CreateDirectory(Path.Combine(box.Device, "My Documents"))
             File.WriteAllText(Path.Combine(box.Device, "My Documents", "notes.txt"), "not a folder")
+            ' A folder with another attribute beside the directory bit is listed too.
+            Directory.CreateDirectory(Path.Combine(box.Device, "Windows")).Attributes = FileAttributes.Directory Or FileAttributes.ReadOnly
             Ui.Run(Sub()
                        Dim form As frmAutoSetup = PastFirstOk()
                        Ctl(Of Button)(form, "Button2").PerformClick()
@@ -128,7 +130,7 @@ Public Class WizardTests
                                                                         Click(f, "OK")
                                                                     End Sub)
                        Ctl(Of Button)(form, "Button4").PerformClick()
-                       Assert.Equal(New String() {"My Documents", "Program Files"}, level1)
+                       Assert.Equal(New String() {"My Documents", "Program Files", "Windows"}, level1)
                        Assert.Equal(New String() {"Data"}, level3)
                        Assert.Equal(0, documents)
                        Assert.Equal("\Program Files\Pocket Flight Log\PFL2.cdb", Ctl(Of TextBox)(form, "TextBox1").Text)
