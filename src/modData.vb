@@ -49,19 +49,22 @@ Public Module modData
         End If
         dbConnection.Open()
 
-        Dim cmd As New OleDbCommand(strSQLCmd, dbConnection)
+        Try
+            Dim cmd As New OleDbCommand(strSQLCmd, dbConnection)
 
-        ' With no dataset, the return value is the number of rows affected. Otherwise Fill adds
-        ' rows into the caller's dataset and returns the number added.
-        If dsResults Is Nothing Then
-            intReturnVal = cmd.ExecuteNonQuery
-        Else
-            Dim da As New OleDbDataAdapter
-            da.SelectCommand = cmd
-            intReturnVal = da.Fill(dsResults)
-        End If
+            ' With no dataset, the return value is the number of rows affected. Otherwise Fill adds
+            ' rows into the caller's dataset and returns the number added.
+            If dsResults Is Nothing Then
+                intReturnVal = cmd.ExecuteNonQuery
+            Else
+                Dim da As New OleDbDataAdapter
+                da.SelectCommand = cmd
+                intReturnVal = da.Fill(dsResults)
+            End If
 
-        dbConnection.Close()
+        Finally
+            dbConnection.Close()
+        End Try
 
     End Sub
 
@@ -69,7 +72,7 @@ Public Module modData
     '* This method populates the parameters for the given object   *
     '* with specified values                                       *
     '***************************************************************
-    Private Sub PopulateCommandParms(ByVal arParms() As SqlParameter, ByRef cmd As SqlCommand)
+    Private Sub PopulateCommandParms(ByVal arParms() As OleDbParameter, ByRef cmd As OleDbCommand)
 
         Dim intCount As Integer
         ' The caller's own parameter objects are added. An empty array skips the loop because
@@ -84,7 +87,7 @@ Public Module modData
     '* This function populates the output parameters for the      *
     '* stored procedures                                          *
     '**************************************************************
-    Private Sub PopulateOutputParms(ByVal cmd As SqlCommand, ByRef arParms() As SqlParameter)
+    Private Sub PopulateOutputParms(ByVal cmd As OleDbCommand, ByRef arParms() As OleDbParameter)
 
         Dim intCount As Integer
         For intCount = LBound(arParms) To UBound(arParms)
@@ -100,13 +103,13 @@ Public Module modData
     '**************************************************************
     '* This procedure is responsible for executing a Stored Proc  *
     '**************************************************************
-    Public Sub ExecSP(ByVal strProcName As String, ByRef intReturnVal As Integer, Optional ByVal strAppID As String = "", Optional ByRef ParmArray As SqlParameter() = Nothing, Optional ByRef dsResults As DataSet = Nothing)
+    Public Sub ExecSP(ByVal strProcName As String, ByRef intReturnVal As Integer, Optional ByVal strAppID As String = "", Optional ByRef ParmArray As OleDbParameter() = Nothing, Optional ByRef dsResults As DataSet = Nothing)
 
-        Dim dbConnection As New SqlConnection
+        Dim dbConnection As New OleDbConnection
         dbConnection.ConnectionString = "Provider=""Microsoft.Jet.OLEDB.4.0"";Data Source=""" + sMDBPath + """"
         dbConnection.Open()
 
-        Dim cmd As New SqlCommand
+        Dim cmd As New OleDbCommand
         cmd.CommandText = strProcName
         cmd.CommandType = CommandType.StoredProcedure
         cmd.Connection = dbConnection
@@ -121,7 +124,7 @@ Public Module modData
             ' Unlike ExecSQL, any dataset passed in is replaced, so a non-Nothing argument only
             ' selects the fill path.
             dsResults = New DataSet
-            Dim da As New SqlDataAdapter
+            Dim da As New OleDbDataAdapter
             da.SelectCommand = cmd
             intReturnVal = da.Fill(dsResults)
         End If
@@ -144,9 +147,7 @@ Public Module modData
         Dim PFLRegKey As Microsoft.Win32.RegistryKey
 
         Try
-            ' CreateSubKey creates the key if absent and opens it writable, which needs write
-            ' access to HKEY_LOCAL_MACHINE. The other readers use OpenSubKey.
-            PFLRegKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\\EvroTia\\DatabaseSync")
+            PFLRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\EvroTia\\DatabaseSync")
 
             If PFLRegKey Is Nothing Then
                 MsgBox("Can't find PFL Desklog.  Please install and try again.", 16, "PFL Registry Entry Not Found")
@@ -155,6 +156,7 @@ Public Module modData
                 ' key is Nothing or an exception is caught, the function returns Nothing.
                 sPFLDesktopDirectory = PFLRegKey.GetValue("DesktopDBPath", System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) & "\Pocket Flight Log\Data\PFL2.mdb")
             End If
+            If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
             Exit Function
 
         Catch ex As Exception
@@ -185,6 +187,7 @@ Public Module modData
                 ' exception returns Nothing.
                 sInstallDesktopDirectory = PFLRegKey.GetValue("InstalledDir", "c:\Program Files\Pocket Flight Log")
             End If
+            If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
             Exit Function
 
         Catch ex As Exception
@@ -214,6 +217,7 @@ Public Module modData
                 ' This device default keeps its trailing backslash, unlike the desktop defaults.
                 sPFLInstallDeviceDirectory = PFLRegKey.GetValue("InstalledDeviceDir", "\Program Files\Pocket Flight Log\")
             End If
+            If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
             Exit Function
 
         Catch ex As Exception
@@ -246,8 +250,10 @@ Public Module modData
 
             'Write the device directory
             PFLRegKey.SetValue("DeviceDBPath", sCDBPath)
+            PFLRegKey.Close()
 
         Catch ex As Exception
+            If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
             MsgBox(ex.Message, 16, "Registry Write Error")
             Return False
         End Try
@@ -259,6 +265,7 @@ Public Module modData
             PFLRegKey.SetValue("DesktopDBPath", sMDBPath)
 
         Catch ex As Exception
+            If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
             MsgBox(ex.Message, 16, "Registry Write Error")
             Return False
         End Try

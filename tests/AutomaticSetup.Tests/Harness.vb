@@ -33,7 +33,12 @@ Public Class Sandbox
         Using key As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\\Microsoft\\Windows CE Services")
             key.SetValue("InstalledDir", Root)
         End Using
-        ' modData reads the registry once per process, as the program does at its start.
+        ReadPaths()
+    End Sub
+
+    ' modData reads the registry once per process, as the program does at its start. Mono sets
+    ' modData up when it compiles a method that uses it, so this one runs after the keys are written.
+    Private Shared Sub ReadPaths()
         modData.sMDBPath = sPFLDesktopDirectory()
         modData.sMDBOldPath = sInstallDesktopDirectory() + "\Data\PFL2Old.mdb"
     End Sub

@@ -1,3 +1,5 @@
+Imports Microsoft.Win32
+
 ''' <summary>Jobs 1 to 5 and 11: the wizard's window, its first OK, the paths and the device browser.</summary>
 Public Class WizardTests
 
@@ -40,6 +42,19 @@ Public Class WizardTests
                        Assert.Equal("\Program Files\Pocket Flight Log", form.sDeviceInstalledDir)
                        form.Close()
                    End Sub)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DesktopPathReader_WithoutTheInstallersKey_SaysSoAndWritesNothing()
+        Using box As New Sandbox
+            Registry.LocalMachine.DeleteSubKeyTree("SOFTWARE\EvroTia\DatabaseSync")
+            Dim answered As List(Of String) = Press("PFL Registry Entry Not Found", "OK")
+            Dim sPath As String = ""
+            Ui.Run(Sub() sPath = sPFLDesktopDirectory())
+            Assert.Null(sPath)
+            Assert.Single(answered)
+            Assert.Null(Registry.LocalMachine.OpenSubKey("SOFTWARE\EvroTia\DatabaseSync"))
         End Using
     End Sub
 
