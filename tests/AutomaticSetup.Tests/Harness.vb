@@ -80,7 +80,7 @@ Public Module Ui
                      Catch ex As Exception
                          failure = ex
                      Finally
-                         For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                         For Each f As Form In Shown()
                              f.Close()
                          Next
                          Application.DoEvents()
@@ -89,7 +89,7 @@ Public Module Ui
                  End Sub)
         If Not done.Wait(TimeSpan.FromSeconds(40)) Then
             ' A dialog nobody answered: close it so that the tests after this one can run.
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+            For Each f As Form In Shown()
                 f.BeginInvoke(New Action(AddressOf f.Close))
             Next
             done.Wait(TimeSpan.FromSeconds(20))
@@ -97,6 +97,16 @@ Public Module Ui
         End If
         If failure IsNot Nothing Then Throw New Exception("Form code failed", failure)
     End Sub
+
+    ''' <summary>The open forms. Another thread may open or close one while the list is read: then it is read again.</summary>
+    Private Function Shown() As Form()
+        Do
+            Try
+                Return Application.OpenForms.Cast(Of Form).ToArray()
+            Catch ex As InvalidOperationException
+            End Try
+        Loop
+    End Function
 
     ''' <summary>Lets the form's thread handle its messages until the condition holds.</summary>
     Public Sub Pump(ByVal condition As Func(Of Boolean), ByVal what As String)
@@ -125,7 +135,7 @@ Public Module Ui
         Dim t As New Thread(Sub()
                                 Dim limit As Date = Now.AddSeconds(30)
                                 While seen.Count < times AndAlso Now < limit
-                                    For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                    For Each f As Form In Shown()
                                         If f.Visible AndAlso title(f.Text) Then
                                             SyncLock seen
                                                 seen.Add(f.Text)

@@ -119,7 +119,8 @@ Public Class TransferTests
     Public Sub DeviceDroppingDuringTheCopy_BringsTheConnectPrompt_AndCancelEndsIncomplete()
         Using box As Sandbox = WithDatabases()
             ' The shell database is a pipe, so the transfer waits in StartupStuff's copy of it
-            ' until the device has gone.
+            ' until the device has gone. Another process writes it: Mono checks sharing within
+            ' this one and would refuse the copy or the writer, whichever opened it second.
             Dim shell As String = Path.Combine(box.Desktop, "Data", "PFL2-2002Shell.mdb")
             File.Delete(shell)
             Diagnostics.Process.Start("mkfifo", """" & shell & """").WaitForExit()
@@ -127,8 +128,7 @@ Public Class TransferTests
             Dim incomplete As List(Of String) = Press("Setup Incomplete", "OK")
             Dim label As String = Transfer(afterSecondOk:=Sub()
                                                               Directory.Delete(box.Device, True)
-                                                              Using pipe As New FileStream(shell, FileMode.Open, FileAccess.Write)
-                                                              End Using
+                                                              Diagnostics.Process.Start("cp", "/dev/null """ & shell & """").WaitForExit()
                                                           End Sub)
             Assert.Equal("Device Not Connected.  Please connect and try again.", label)
             Assert.Single(prompt)
