@@ -18,7 +18,7 @@ Partial Public Class frmAutoSetup
 
     Private Function Rebuild() As Boolean
         Dim nRec As Integer
-        Dim strTibbleName As String = "Unknown"
+        Dim strTableName As String = "Unknown"
         ' The path is quoted inside the connection string so that paths containing spaces or
         ' semicolons still parse.
         cnNew.ConnectionString = "Provider=""Microsoft.Jet.OLEDB.4.0"";Data Source=""" & sMDBPath & """"
@@ -63,7 +63,7 @@ Partial Public Class frmAutoSetup
             ExecSQL("DELETE FROM tblUserPref ", nRec, "New", Nothing)
 
             'now we have to build all the new data
-            strTibbleName = "Aircraft Type"
+            strTableName = "Aircraft Type"
             ' With AcceptChangesDuringFill off, the filled rows stay in the Added state, so the
             ' Update on the New adapter inserts every one of them into the new database. If it
             ' were left on, the rows would be Unchanged and Update would write nothing.
@@ -71,34 +71,34 @@ Partial Public Class frmAutoSetup
             daAcftOld.Fill(dsTempLoader, "tblAcftType")
             daAcftNew.Update(dsTempLoader, "tblAcftType")
 
-            strTibbleName = "Annual Totals"
+            strTableName = "Annual Totals"
             daAnnTotOld.AcceptChangesDuringFill = False
             daAnnTotOld.Fill(dsTempLoader, "tblAnnualTotals")
             daAnnTotNew.Update(dsTempLoader, "tblAnnualTotals")
 
-            strTibbleName = "Aux Flight" 'Aux Flight MUST GO BEFORE Flight Log
+            strTableName = "Aux Flight" 'Aux Flight MUST GO BEFORE Flight Log
             daAuxFltOld.AcceptChangesDuringFill = False
             daAuxFltOld.Fill(dsTempLoader, "tblAuxFlightTime")
             daAuxFltNew.Update(dsTempLoader, "tblAuxFlightTime")
 
-            strTibbleName = "Currency Info"
+            strTableName = "Currency Info"
 
-            strTibbleName = "Event Acc"
+            strTableName = "Event Acc"
             daEvntAccOld.AcceptChangesDuringFill = False
             daEvntAccOld.Fill(dsTempLoader, "tblEventAcc")
             daEvntAccNew.Update(dsTempLoader, "tblEventAcc")
 
-            strTibbleName = "Event Info"
+            strTableName = "Event Info"
             daEvntInfOld.AcceptChangesDuringFill = False
             daEvntInfOld.Fill(dsTempLoader, "tblEventInfo")
             daEvntInfNew.Update(dsTempLoader, "tblEventInfo")
 
-            strTibbleName = "Event Type"
+            strTableName = "Event Type"
             daEvntTypeOld.AcceptChangesDuringFill = False
             daEvntTypeOld.Fill(dsTempLoader, "tblEventType")
             daEvntTypeNew.Update(dsTempLoader, "tblEventType")
 
-            strTibbleName = "Flight Log"
+            strTableName = "Flight Log"
             'daFlightLogOLD and daFlightLogNEW work on the real tables, not on views.
 
             'the previous version of ACOM had a different time format.  We use a char datatype - see Flight Log form.
@@ -162,7 +162,7 @@ Partial Public Class frmAutoSetup
             sStatus = "ALTER TABLE tblFlightLogPPC DROP Inx"
             ExecSQL(sStatus, nRec, "New", Nothing)
 
-            strTibbleName = "ICAO"
+            strTableName = "ICAO"
             'KDOV is kept as ICAOID 1
             ExecSQL("SELECT tblICAO.ICAO FROM(tblICAO) WHERE (((tblICAO.ICAO)=""KDOV""))", nRec, "", dsTempLoader)
             If nRec > 1 Then
@@ -174,12 +174,12 @@ Partial Public Class frmAutoSetup
             daICAOOld.Fill(dsTempLoader, "tblICAO")
             daICAONew.Update(dsTempLoader, "tblICAO")
 
-            strTibbleName = "OPR Data"
+            strTableName = "OPR Data"
             daOPROld.AcceptChangesDuringFill = False
             daOPROld.Fill(dsTempLoader, "tblOPRData")
             daOPRNew.Update(dsTempLoader, "tblOPRData")
 
-            strTibbleName = "Period Name"
+            strTableName = "Period Name"
             daPeriodOld.AcceptChangesDuringFill = False
             daPeriodOld.Fill(dsTempLoader, "tblPeriodName")
             ' Rows(5) is the sixth row. With fewer rows this throws, and the whole rebuild reports
@@ -187,17 +187,17 @@ Partial Public Class frmAutoSetup
             dsTempLoader.Tables("tblPeriodName").Rows(5).Item("PeriodID") = 6
             daPeriodNew.Update(dsTempLoader, "tblPeriodName")
 
-            strTibbleName = "User Pref"
+            strTableName = "User Pref"
             daUserPrefOld.AcceptChangesDuringFill = False
             daUserPrefOld.Fill(dsTempLoader, "tblUserPref")
             daUserPrefNew.Update(dsTempLoader, "tblUserPref")
             dsTempLoader = Nothing
 
         Catch ex As Exception
-            ' strTibbleName names the step that failed. Style 16 is the critical icon. Tables
+            ' strTableName names the step that failed. Style 16 is the critical icon. Tables
             ' deleted or copied before the failure stay as they are, because nothing here rolls
             ' them back.
-            MsgBox(ex.Message & vbCr & "Please Try Again", 16, "Table:" & strTibbleName & " Index Error")
+            MsgBox(ex.Message & vbCr & "Please Try Again", 16, "Table:" & strTableName & " Index Error")
             Return False
         End Try
 

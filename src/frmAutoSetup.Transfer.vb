@@ -91,23 +91,23 @@ Partial Public Class frmAutoSetup
 	
 	''' <summary>
 	''' Copies the device database (sCDBPath) over the desktop file at sMDBOldPath, rebuilds its
-	''' indexes, then backs up the database on the device. The first pass jumps to label 10 and
+	''' indexes, then backs up the database on the device. The first pass jumps to TryCopy and
 	''' skips the connect prompt. NewTry is reached again only when the device reports not
 	''' connected, and the user can leave that loop with Cancel, which returns False.
 	''' </summary>
 	Private Function CopyFromDevice() As Boolean
         Dim iCpyDev As Integer
         Dim MsgReturn As MsgBoxResult
-        GoTo 10
+        GoTo TryCopy
 NewTry:
         MsgReturn = MsgBox("Ensure your device is turned on and connected to your computer via ActiveSync." & vbCr & "Ensure Pocket Flight Log is NOT running on your desktop or device.  Then, hit OK", vbOKCancel, "Connect Device Before Proceeding!")
         If MsgReturn <> MsgBoxResult.Ok Then
             MsgBox("Your database setup is not complete.  Run DatabaseSyncSetup.exe later to enable printing and database backup on your desktop computer", MsgBoxStyle.OkOnly, "Setup Incomplete")
             Return False
         End If
-10:
-        Dim achung As String
-        achung = ""
+TryCopy:
+        Dim sLastStep As String
+        sLastStep = ""
         Try
             pbDeviceToDesktop.Visible = True
             ' Any earlier animation thread is stopped first, so only one LookBusy loop writes to
@@ -132,27 +132,27 @@ NewTry:
 
                 Case 0
                     'successful copy here
-                    achung = " Successful Copy From Device"
+                    sLastStep = " Successful Copy From Device"
                     System.Environment.CurrentDirectory = sCurDir
                     Label1.Text = "Database Copied From Device"
                     Label2.Text = ""
                     Label3.Text = ""
                     StatusBar1.Text = "Rebuilding Database Indexes...Please wait."
-                    achung = " Before Rebuild"
+                    sLastStep = " Before Rebuild"
                     If Rebuild() Then
                         Dim DeviceBackupOK As Boolean
-                        achung = " After Rebuild"
-                        achung = " Before Device Backup"
-                        achung = " ES:2"
+                        sLastStep = " After Rebuild"
+                        sLastStep = " Before Device Backup"
+                        sLastStep = " ES:2"
                         ' A failed device backup only shows a message. The copy still counts as
                         ' done and the function returns True.
                         DeviceBackupOK = RAPIhelper.BackupPFL2(m_rapi, sDeviceInstalledDir)
 
-                        achung = " ES:3"
+                        sLastStep = " ES:3"
                         If DeviceBackupOK = False Then
                             MsgBox("Close Pocket Flight Log and Try Again")
                         End If
-                        achung = " ES:4"
+                        sLastStep = " ES:4"
                         CopyFromDevice = True
                     Else
                         CopyFromDevice = False
@@ -166,7 +166,7 @@ NewTry:
                     'device would be copied to another directory which would
                     'then be sync'ed.  If the data.cdb file does not exist
                     'then just ship data.mdb
-                    achung = " No Data Folder"
+                    sLastStep = " No Data Folder"
                     System.Environment.CurrentDirectory = sCurDir
                     Label1.Text = "Initializing Database on Device"
                     Label2.Text = ""
@@ -194,13 +194,13 @@ NewTry:
                 ' This code goes back to the connect prompt, so the copy is retried until it works
                 ' or the user cancels.
                 Case -2147023170
-                    achung = " Connect Device Error"
+                    sLastStep = " Connect Device Error"
                     Label1.Text = "Device Not Connected.  Please connect and try again."
                     Label2.Text = ""
                     Label3.Text = ""
                     GoTo NewTry
                 Case Else
-                    achung = " Unknown Result"
+                    sLastStep = " Unknown Result"
                     Label1.Text = "Unkown Result Code: " & CStr(iCpyDev)
                     Label2.Text = ""
                     Label3.Text = ""
@@ -211,15 +211,15 @@ NewTry:
                     Exit Function
             End Select
         Catch ex As System.Exception
-            ' achung records the last step reached, so the error message can say where the failure
+            ' sLastStep records the last step reached, so the error message can say where the failure
             ' happened. " No Data Folder" means the exception came while the device data folder
             ' was being created, so it is reported as a path error.
-            If achung = " No Data Folder" Then
+            If sLastStep = " No Data Folder" Then
 
                 MsgBox("The Paths you chose are incorrect.  Please examine them carefully and try again." & vbCrLf & "If the path does not end with PFL2.mdb or PFL2.cdb, pleaase choose Set Paths and then Browse." & vbCrLf & "If you are sure the paths are correct contact support@evrotia.com for help", MsgBoxStyle.Critical + MsgBoxStyle.OkOnly, "Set Path Error")
                 Err.Clear()
             Else
-                MsgBox(ex.Message & ". " & achung, MsgBoxStyle.Critical, "Copy Database From Device Error")
+                MsgBox(ex.Message & ". " & sLastStep, MsgBoxStyle.Critical, "Copy Database From Device Error")
             End If
         Finally
             StopThread()

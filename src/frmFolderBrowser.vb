@@ -134,7 +134,7 @@ Public Class frmFolderBrowser
         Me.TextBox1.Text = sFullPath + "\"
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmFolderBrowser_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Not m_rapi.Connected Then m_rapi.Connect()
         TreeView1.Nodes.Clear()
         Dim oRoot As System.Windows.Forms.TreeNode
