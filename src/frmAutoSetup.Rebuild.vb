@@ -194,10 +194,9 @@ Partial Public Class frmAutoSetup
             dsTempLoader = Nothing
 
         Catch ex As Exception
-            ' strTableName names the step that failed. Style 16 is the critical icon. Tables
-            ' deleted or copied before the failure stay as they are, because nothing here rolls
-            ' them back.
-            MsgBox(ex.Message & vbCr & "Please Try Again", 16, "Table:" & strTableName & " Index Error")
+            ' strTableName names the step that failed. Tables deleted or copied before the failure
+            ' stay as they are, because nothing here rolls them back.
+            MsgBox(ex.Message & vbCr & "Please Try Again", MsgBoxStyle.Critical, "Table:" & strTableName & " Index Error")
             Return False
         End Try
 
@@ -241,7 +240,7 @@ Partial Public Class frmAutoSetup
             Catch ex As Exception
                 ' If the registry lookup fails, whatever path values were already held are still
                 ' shown, and the user can edit them before clicking again.
-                MsgBox(ex.Message, 16, "Can't Find Device Registry Inputs")
+                MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Device Registry Inputs")
             End Try
             TextBox1.Text = sCDBPath
             TextBox2.Text = sMDBPath

@@ -1,7 +1,6 @@
 Option Strict Off
 Option Explicit On
 Imports OpenNETCF.Desktop.Communication
-Imports VB = Microsoft.VisualBasic
 Imports System.Drawing
 Imports System.Data
 Partial Public Class frmAutoSetup
@@ -204,7 +203,7 @@ TryCopy:
                     Label1.Text = "Unkown Result Code: " & CStr(iCpyDev)
                     Label2.Text = ""
                     Label3.Text = ""
-                    MsgBox("Result Code: " & CStr(iCpyDev) & VB.Chr(013) & "Copy from device incomplete.  Please doublecheck the file locations" & VB.Chr(013) & "Please visit www.evrotia.com and report this code", MsgBoxStyle.Information, "Unknown transfer status")
+                    MsgBox("Result Code: " & CStr(iCpyDev) & vbCr & "Copy from device incomplete.  Please doublecheck the file locations" & vbCr & "Please visit www.evrotia.com and report this code", MsgBoxStyle.Information, "Unknown transfer status")
                     ' This flag is set only for unknown result codes.
                     bRedoDevToDesk = True
                     CopyFromDevice = False
@@ -283,7 +282,7 @@ TryCopy:
 					Label1.Text = "Unknown Result Code: " & CStr(iCpyDsk)
 					Label2.Text = ""
 					Label3.Text = ""
-					MsgBox("Result Code: " & CStr(iCpyDsk) & VB.Chr(013) & "Unknown transfer error.  Please doublecheck the file locations" & VB.Chr(013) & "Please visit www.evrotia.com and report this code", MsgBoxStyle.Information, "Unknown transfer status")
+					MsgBox("Result Code: " & CStr(iCpyDsk) & vbCr & "Unknown transfer error.  Please doublecheck the file locations" & vbCr & "Please visit www.evrotia.com and report this code", MsgBoxStyle.Information, "Unknown transfer status")
 					' This flag is set only for unknown result codes.
 					bRedoDeskToDev = True
 					SetupSync = False
@@ -304,7 +303,7 @@ TryCopy:
 	''' </summary>
 	Private Sub LookBusy()
 		Try 
-			While 1
+			While True
 				System.Threading.Thread.Sleep(1000)
 				System.Threading.Thread.Sleep(500)
 				Label1.Text = "Transferring Database"

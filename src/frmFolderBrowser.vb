@@ -75,9 +75,9 @@ Public Class frmFolderBrowser
                     Dim oChild As New System.Windows.Forms.TreeNode
                     oChild.Text = fileInfo.FileName
 
-                    ' Only entries with the directory bit (16) set are added, whatever other
+                    ' Only entries with the directory bit set are added, whatever other
                     ' attributes they carry. Files never appear.
-                    If (fileInfo.FileAttributes And 16) = 16 Then
+                    If (fileInfo.FileAttributes And IO.FileAttributes.Directory) = IO.FileAttributes.Directory Then
                         'folder
                         oChild.ImageIndex = 0
                         oChild.SelectedImageIndex = 0

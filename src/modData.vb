@@ -150,7 +150,7 @@ Public Module modData
             PFLRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\EvroTia\\DatabaseSync")
 
             If PFLRegKey Is Nothing Then
-                MsgBox("Can't find PFL Desklog.  Please install and try again.", 16, "PFL Registry Entry Not Found")
+                MsgBox("Can't find PFL Desklog.  Please install and try again.", MsgBoxStyle.Critical, "PFL Registry Entry Not Found")
             Else
                 ' A missing DesktopDBPath value falls back to PFL2.mdb under Program Files. If the
                 ' key is Nothing or an exception is caught, the function returns Nothing.
@@ -160,7 +160,7 @@ Public Module modData
             Exit Function
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Can't Find Pocket Flight Log's Database File PFL2.mdb")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log's Database File PFL2.mdb")
             Exit Try
         End Try
 
@@ -180,7 +180,7 @@ Public Module modData
             PFLRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\EvroTia\\DatabaseSync")
 
             If PFLRegKey Is Nothing Then
-                MsgBox("Can't find PFL Desklog.  Please install and try again.", 16, "PFL Registry Entry Not Found")
+                MsgBox("Can't find PFL Desklog.  Please install and try again.", MsgBoxStyle.Critical, "PFL Registry Entry Not Found")
                 sInstallDesktopDirectory = ""
             Else
                 ' A missing value falls back to this fixed path. A missing key returns "", and an
@@ -191,7 +191,7 @@ Public Module modData
             Exit Function
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Can't Find Pocket Flight Log")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log")
             Exit Try
         End Try
 
@@ -211,7 +211,7 @@ Public Module modData
             PFLRegKey = Registry.LocalMachine.OpenSubKey("SOFTWARE\\EvroTia\\DatabaseSync")
 
             If PFLRegKey Is Nothing Then
-                MsgBox("Can't find PFL Desklog.  Please install and try again.", 16, "PFL Registry Entry Not Found")
+                MsgBox("Can't find PFL Desklog.  Please install and try again.", MsgBoxStyle.Critical, "PFL Registry Entry Not Found")
                 sPFLInstallDeviceDirectory = ""
             Else
                 ' This device default keeps its trailing backslash, unlike the desktop defaults.
@@ -221,7 +221,7 @@ Public Module modData
             Exit Function
 
         Catch ex As Exception
-            MsgBox(ex.Message, 16, "Can't Find Pocket Flight Log on Your Device")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log on Your Device")
             Exit Try
         End Try
 
@@ -239,7 +239,7 @@ Public Module modData
 
         ' Both paths are checked before any write, so a blank value never reaches the registry.
         If Trim$(sMDBPath) = "" Or Trim$(sCDBPath) = "" Then
-            MsgBox("Desktop and Device Locations can not be blank!", 16, "Set Path Error")
+            MsgBox("Desktop and Device Locations can not be blank!", MsgBoxStyle.Critical, "Set Path Error")
             Return False
         End If
 
@@ -254,7 +254,7 @@ Public Module modData
 
         Catch ex As Exception
             If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
-            MsgBox(ex.Message, 16, "Registry Write Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Registry Write Error")
             Return False
         End Try
 
@@ -266,7 +266,7 @@ Public Module modData
 
         Catch ex As Exception
             If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
-            MsgBox(ex.Message, 16, "Registry Write Error")
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Registry Write Error")
             Return False
         End Try
 
