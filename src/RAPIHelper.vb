@@ -18,8 +18,7 @@ Module RAPIhelper
                 Exit Function
             End If
             If oRAPI.Connected = False Then
-                oRAPI.Connect() 'Connect 
-            Else
+                oRAPI.Connect()
             End If
 
             If oRAPI.Connected = True Then
@@ -56,8 +55,6 @@ Module RAPIhelper
                     oRAPI.Disconnect()
                     BackupPFL2 = False
                     Exit Function
-                Finally
-
                 End Try
             Else
                 Exit Function
@@ -83,9 +80,7 @@ Module RAPIhelper
 
 
         If oRAPI.Connected = False Then
-            oRAPI.Connect() 'Connect 
-        Else
-
+            oRAPI.Connect()
         End If
 
         If oRAPI.Connected = True Then
@@ -117,22 +112,17 @@ Module RAPIhelper
     Public Function GetDeviceInstalledDir(ByVal oRAPI As RAPI) As String
 
         If oRAPI.Connected = False Then
-            oRAPI.Connect() 'Connect 
-        Else
-
+            oRAPI.Connect()
         End If
 
         Try
 
             Dim DeviceSetting As OpenNETCF.Desktop.Communication.CERegistryKey
             DeviceSetting = OpenNETCF.Desktop.Communication.CERegistry.LocalMachine.OpenSubKey("SOFTWARE\EvroTia\PocketFlightLog\Settings")
-            Dim DeviceDBPathValue As Object
 
             ' If the value is missing, the default install folder is returned. Any error
             ' reading the key returns an empty string.
-            DeviceDBPathValue = DeviceSetting.GetValue("DeviceInstalledDir", "\Program Files\Pocket Flight Log")
-
-            GetDeviceInstalledDir = DeviceDBPathValue.ToString
+            GetDeviceInstalledDir = DeviceSetting.GetValue("DeviceInstalledDir", "\Program Files\Pocket Flight Log").ToString
             DeviceSetting.Close()
 
         Catch e As Exception
@@ -151,20 +141,15 @@ Module RAPIhelper
     Public Function GetDeviceDBPath(ByVal oRAPI As RAPI) As String
 
         If oRAPI.Connected = False Then
-            oRAPI.Connect() 'Connect 
-        Else
-
+            oRAPI.Connect()
         End If
 
         Try
 
             Dim DeviceSetting As OpenNETCF.Desktop.Communication.CERegistryKey
             DeviceSetting = OpenNETCF.Desktop.Communication.CERegistry.LocalMachine.OpenSubKey("SOFTWARE\EvroTia\PocketFlightLog\Settings")
-            Dim DeviceDBPathValue As Object
 
-            DeviceDBPathValue = DeviceSetting.GetValue("DeviceDBPath", "\Program Files\Pocket Flight Log\Data\PFL2.cdb")
-
-            GetDeviceDBPath = DeviceDBPathValue.ToString
+            GetDeviceDBPath = DeviceSetting.GetValue("DeviceDBPath", "\Program Files\Pocket Flight Log\Data\PFL2.cdb").ToString
             DeviceSetting.Close()
 
         Catch e As Exception

@@ -1,5 +1,4 @@
 Imports OpenNETCF.Desktop.Communication
-Imports SSCE = OpenNETCF.Desktop.Communication
 
 Imports System.Data.OleDb
 
@@ -255,10 +254,9 @@ Partial Public Class frmAutoSetup
             sMDBPath = TextBox2.Text
             'save the directory paths we get here.
 
-            Dim b As Boolean = SavePathsToRegistry(sCDBPath)
             ' Returning here, before the controls are disabled, lets the user correct the paths
             ' and click OK again.
-            If b = False Then
+            If SavePathsToRegistry(sCDBPath) = False Then
                 Exit Sub
             End If
 

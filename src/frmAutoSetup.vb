@@ -1,5 +1,4 @@
 Imports OpenNETCF.Desktop.Communication
-Imports OpenNETCF.WindowsCE
 Imports System.Math
 Imports System.Threading
 Imports System.IO.IsolatedStorage

@@ -161,7 +161,6 @@ Public Module modData
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log's Database File PFL2.mdb")
-            Exit Try
         End Try
 
         If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
@@ -192,7 +191,6 @@ Public Module modData
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log")
-            Exit Try
         End Try
 
         If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
@@ -222,7 +220,6 @@ Public Module modData
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Can't Find Pocket Flight Log on Your Device")
-            Exit Try
         End Try
 
         If Not PFLRegKey Is Nothing Then PFLRegKey.Close()
